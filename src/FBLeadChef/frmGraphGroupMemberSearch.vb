@@ -27,6 +27,23 @@ Public Class frmGraphGroupMemberSearch
 
     End Sub
 
+    ' Records the embedded browser's emulation mode for this program's executable name.
+    Private Sub SetBrowserMode(ByVal mode As Integer)
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main\FeatureControl\FEATURE_BROWSER_EMULATION")
+            key.SetValue(IO.Path.GetFileName(Application.ExecutablePath), mode, Microsoft.Win32.RegistryValueKind.DWord)
+        End Using
+    End Sub
+
+    ' Activates this program's open form whose title is the given text, if there is one.
+    Private Sub FocusOnWindow(ByVal title As String)
+        For Each frm As Form In Application.OpenForms
+            If frm.Text = title Then
+                frm.Activate()
+                Exit For
+            End If
+        Next
+    End Sub
+
     Function Notifications_Progress(ByVal task_type As String, ByVal task_description As String) As Object
         If task_type = "m7ykw" Then 'Complete Progress line
 
