@@ -52,7 +52,34 @@ Public Class ColorManipulations
 #End Region
 
     Public Shared Function HSL2RGB(ByVal h As Double, ByVal sl As Double, ByVal l As Double) As ColorRGB
-        Return Nothing
+        ' Chroma is the spread between the largest and smallest channel, as diff in RGB2HSL.
+        Dim chroma As Double = (1 - Math.Abs(2 * l - 1)) * sl
+        ' Hue in sixths of the circle, kept within 0 to 6 for hues past 360 degrees.
+        Dim sixth As Double = ((h Mod 360 + 360) Mod 360) / 60
+        Dim second As Double = chroma * (1 - Math.Abs(sixth Mod 2 - 1))
+        Dim min As Double = l - chroma / 2
+
+        Dim double_r, double_g, double_b As Double
+        Select Case Math.Floor(sixth)
+            Case 0
+                double_r = chroma : double_g = second
+            Case 1
+                double_r = second : double_g = chroma
+            Case 2
+                double_g = chroma : double_b = second
+            Case 3
+                double_g = second : double_b = chroma
+            Case 4
+                double_r = second : double_b = chroma
+            Case Else
+                double_r = chroma : double_b = second
+        End Select
+
+        Dim rgb As ColorRGB
+        rgb.R = CByte(Math.Round((double_r + min) * 255))
+        rgb.G = CByte(Math.Round((double_g + min) * 255))
+        rgb.B = CByte(Math.Round((double_b + min) * 255))
+        Return rgb
     End Function
 
 
