@@ -52,6 +52,12 @@ Public Class frmGraphGroupMemberSearch
         End If
     End Function
 
+    Private Sub frmGraphGroupMemberSearch_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        LoadAllPages(webBrowser)
+        List_ofConvertedUIDs = GetAllMembers(webBrowser)
+        Me.Close()
+    End Sub
+
     Private Sub frmGraphGroupMemberSearch_FormClosing(sender As Object, e As System.EventArgs) Handles Me.FormClosing
         cancel_operation = True
     End Sub
@@ -86,7 +92,7 @@ Public Class frmGraphGroupMemberSearch
         WaitForBrowserToComplete(browser)
         WaitSeconds(1)
         Dim iterator_count As Integer = 0
-        While Not iterator_count = Math.Ceiling(member_count / 30)
+        While Not iterator_count = Math.Ceiling(member_count / 30) AndAlso Not cancel_operation
 
 
                 browser.Document.Body.Focus()
