@@ -79,8 +79,8 @@ public class NetworkSetting {
                 bool MACisON = (bool)conption["IPEnabled"];
                 if (MACisON) {
                     // Each enabled adapter overwrites ns, so the list of the last enabled adapter
-                    // wins. With no enabled adapter, the empty array is returned.
-                    ns = (string[])conption["DNSServerSearchOrder"];
+                    // wins. With no enabled adapter, or no DNS servers on the last one, the empty array is returned.
+                    ns = (string[])conption["DNSServerSearchOrder"] ?? new string[0];
                 }
             }
         }

@@ -73,7 +73,7 @@ Public Class frmGraphGroupMemberSearch
 
     End Sub
 
-    Public Sub WaitSeconds(ByVal intSeconds As Integer)
+    Public Sub WaitSeconds(ByVal intSeconds As Double)
 
         Dim startTime As Date = DateTime.Now
         Dim span As New TimeSpan
@@ -136,7 +136,9 @@ Public Class frmGraphGroupMemberSearch
             For r = 0 To matchResults.Count - 1
                 RegexObj2 = New Regex(">([\d\D]+?)</a>")
                 Dim matchResults2 As MatchCollection = RegexObj2.Matches(matchResults.Item(r).ToString)
-                GetAllMembers.Add(matchResults2.Item(1).Groups(1).ToString, matchResults2.Item(2).Groups(1).ToString)
+                If matchResults2.Count > 2 Then
+                    GetAllMembers.Item(matchResults2.Item(1).Groups(1).ToString) = matchResults2.Item(2).Groups(1).ToString
+                End If
             Next
         Catch ex As Exception
             GetAllMembers = Nothing
