@@ -1,5 +1,8 @@
 Imports FBLeadChef
 
+' Mono's GDI+ and its font code crash when forms are made on several threads at once, so the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class GroupMemberSearchTests
 
     <Fact>
