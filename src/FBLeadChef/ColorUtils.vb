@@ -5,7 +5,7 @@ Public Module ColorExtensionMethods
         Dim h, s, l As Double
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
         s = s * desaturateBy
-        Return CType(ColorManipulations.HSL2RGB(h, s, l), Color)
+        Return ColorManipulations.HSL2RGB(h, s, l)
     End Function
 
     <System.Runtime.CompilerServices.Extension>
@@ -13,7 +13,7 @@ Public Module ColorExtensionMethods
         Dim h, s, l As Double
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
         l = l * desaturateBy
-        Return CType(ColorManipulations.HSL2RGB(h, s, l), Color)
+        Return ColorManipulations.HSL2RGB(h, s, l)
     End Function
 
     <System.Runtime.CompilerServices.Extension>
@@ -22,7 +22,7 @@ Public Module ColorExtensionMethods
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
         ' The hue is multiplied, not offset: 120 degrees times 0.5 gives 60.
         h = h * desaturateBy
-        Return CType(ColorManipulations.HSL2RGB(h, s, l), Color)
+        Return ColorManipulations.HSL2RGB(h, s, l)
     End Function
 End Module
 
