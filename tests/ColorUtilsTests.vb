@@ -25,8 +25,8 @@ Public Class ColorUtilsTests
     End Sub
 
     <Fact>
-    Public Sub DesturateColorByPercentage_ToZeroGivesTheGreyOfTheSameLightness()
-        Assert.Equal(Color.FromArgb(120, 120, 120), Color.FromArgb(200, 40, 40).DesturateColorByPercentage(0))
+    Public Sub DesaturateColorByPercentage_ToZeroGivesTheGreyOfTheSameLightness()
+        Assert.Equal(Color.FromArgb(120, 120, 120), Color.FromArgb(200, 40, 40).DesaturateColorByPercentage(0))
     End Sub
 
     <Fact>

@@ -1,7 +1,7 @@
 Namespace FBLeadChef
 Public Module ColorExtensionMethods
     <System.Runtime.CompilerServices.Extension>
-    Public Function DesturateColorByPercentage(inColor As Color, desaturateBy As Double) As Color
+    Public Function DesaturateColorByPercentage(inColor As Color, desaturateBy As Double) As Color
         Dim h, s, l As Double
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
         s = s * desaturateBy
@@ -9,19 +9,19 @@ Public Module ColorExtensionMethods
     End Function
 
     <System.Runtime.CompilerServices.Extension>
-    Public Function DarkenColorByPercentage(inColor As Color, desaturateBy As Double) As Color
+    Public Function DarkenColorByPercentage(inColor As Color, darkenBy As Double) As Color
         Dim h, s, l As Double
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
-        l = l * desaturateBy
+        l = l * darkenBy
         Return ColorManipulations.HSL2RGB(h, s, l)
     End Function
 
     <System.Runtime.CompilerServices.Extension>
-    Public Function ChangeHueColorByPercentage(inColor As Color, desaturateBy As Double) As Color
+    Public Function ChangeHueColorByPercentage(inColor As Color, changeHueBy As Double) As Color
         Dim h, s, l As Double
         ColorManipulations.RGB2HSL(New ColorManipulations.ColorRGB(inColor), h, s, l)
         ' The hue is multiplied, not offset: 120 degrees times 0.5 gives 60.
-        h = h * desaturateBy
+        h = h * changeHueBy
         Return ColorManipulations.HSL2RGB(h, s, l)
     End Function
 End Module
