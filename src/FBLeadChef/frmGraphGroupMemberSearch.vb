@@ -7,7 +7,6 @@ Public Class frmGraphGroupMemberSearch
 
     Public List_ofConvertedUIDs As New Dictionary(Of String, String)
 
-    Dim auth_token As String
     Dim member_count As Integer
     Dim cancel_operation As Boolean = False
     Public x_list_of_ids As List(Of String)
@@ -20,7 +19,6 @@ Public Class frmGraphGroupMemberSearch
         Me.member_count = member_count
         
 
-        Me.auth_token = auth_token
         webBrowser.Navigate(url)
         SetBrowserMode(11001)
         ' Add any initialization after the InitializeComponent() call.
@@ -151,7 +149,6 @@ Public Class frmGraphGroupMemberSearch
     Public Function GetSeeMoreElement(ByRef browser As WebBrowser) As HtmlElement
 
         Dim doc As HtmlDocument = browser.Document
-        Dim docTags As HtmlElement = Nothing
         Dim i_outer As HtmlElement = Nothing
         Dim div_outer As HtmlElement = Nothing
         Dim i_inner As HtmlElement = Nothing
