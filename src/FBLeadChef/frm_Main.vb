@@ -1,7 +1,6 @@
 Imports System.Web
 Imports System.Security.Permissions
 Imports System.Net.Mail
-Imports Facebook
 Imports System
 Imports System.Windows.Forms
 Imports MetroFramework
